@@ -1,0 +1,61 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
+    'Windows フォーム デザイナを使用して変更できます。  
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblConfigName = New System.Windows.Forms.Label
+        Me.cbConfigName = New System.Windows.Forms.ComboBox
+        Me.SuspendLayout()
+        '
+        'lblConfigName
+        '
+        Me.lblConfigName.AutoSize = True
+        Me.lblConfigName.Location = New System.Drawing.Point(16, 24)
+        Me.lblConfigName.Name = "lblConfigName"
+        Me.lblConfigName.Size = New System.Drawing.Size(41, 12)
+        Me.lblConfigName.TabIndex = 0
+        Me.lblConfigName.Text = "設定名"
+        '
+        'cbConfigName
+        '
+        Me.cbConfigName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cbConfigName.Location = New System.Drawing.Point(72, 21)
+        Me.cbConfigName.Name = "cbConfigName"
+        Me.cbConfigName.Size = New System.Drawing.Size(216, 20)
+        Me.cbConfigName.TabIndex = 1
+        '
+        'frmMain
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(416, 104)
+        Me.Controls.Add(Me.lblConfigName)
+        Me.Controls.Add(Me.cbConfigName)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.MaximizeBox = False
+        Me.Name = "frmMain"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "NETSWITCH"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblConfigName As System.Windows.Forms.Label
+    Friend WithEvents cbConfigName As System.Windows.Forms.ComboBox
+End Class
