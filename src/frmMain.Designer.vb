@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.lblConfigName = New System.Windows.Forms.Label
         Me.cbConfigName = New System.Windows.Forms.ComboBox
+        Me.btnInput = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'lblConfigName
@@ -40,6 +41,14 @@ Partial Class frmMain
         Me.cbConfigName.Size = New System.Drawing.Size(216, 20)
         Me.cbConfigName.TabIndex = 1
         '
+        'btnInput
+        '
+        Me.btnInput.Location = New System.Drawing.Point(296, 19)
+        Me.btnInput.Name = "btnInput"
+        Me.btnInput.Size = New System.Drawing.Size(104, 24)
+        Me.btnInput.TabIndex = 2
+        Me.btnInput.Text = "入力..."
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -47,6 +56,7 @@ Partial Class frmMain
         Me.ClientSize = New System.Drawing.Size(416, 104)
         Me.Controls.Add(Me.lblConfigName)
         Me.Controls.Add(Me.cbConfigName)
+        Me.Controls.Add(Me.btnInput)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmMain"
@@ -58,4 +68,5 @@ Partial Class frmMain
     End Sub
     Friend WithEvents lblConfigName As System.Windows.Forms.Label
     Friend WithEvents cbConfigName As System.Windows.Forms.ComboBox
+    Friend WithEvents btnInput As System.Windows.Forms.Button
 End Class
