@@ -22,6 +22,8 @@ Partial Class frmMain
         Me.lblConfigName = New System.Windows.Forms.Label
         Me.cbConfigName = New System.Windows.Forms.ComboBox
         Me.btnInput = New System.Windows.Forms.Button
+        Me.btnHelp = New System.Windows.Forms.Button
+        Me.btnAbout = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
         'lblConfigName
@@ -49,6 +51,22 @@ Partial Class frmMain
         Me.btnInput.TabIndex = 2
         Me.btnInput.Text = "入力..."
         '
+        'btnHelp
+        '
+        Me.btnHelp.Location = New System.Drawing.Point(184, 64)
+        Me.btnHelp.Name = "btnHelp"
+        Me.btnHelp.Size = New System.Drawing.Size(104, 24)
+        Me.btnHelp.TabIndex = 3
+        Me.btnHelp.Text = "ヘルプ"
+        '
+        'btnAbout
+        '
+        Me.btnAbout.Location = New System.Drawing.Point(296, 64)
+        Me.btnAbout.Name = "btnAbout"
+        Me.btnAbout.Size = New System.Drawing.Size(104, 24)
+        Me.btnAbout.TabIndex = 4
+        Me.btnAbout.Text = "バージョン情報..."
+        '
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
@@ -57,6 +75,8 @@ Partial Class frmMain
         Me.Controls.Add(Me.lblConfigName)
         Me.Controls.Add(Me.cbConfigName)
         Me.Controls.Add(Me.btnInput)
+        Me.Controls.Add(Me.btnHelp)
+        Me.Controls.Add(Me.btnAbout)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "frmMain"
@@ -69,4 +89,6 @@ Partial Class frmMain
     Friend WithEvents lblConfigName As System.Windows.Forms.Label
     Friend WithEvents cbConfigName As System.Windows.Forms.ComboBox
     Friend WithEvents btnInput As System.Windows.Forms.Button
+    Friend WithEvents btnHelp As System.Windows.Forms.Button
+    Friend WithEvents btnAbout As System.Windows.Forms.Button
 End Class

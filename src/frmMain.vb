@@ -14,4 +14,20 @@ Public Class frmMain
 
     End Sub
 
+    ' ヘルプボタン押下
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+
+        LoadHelp()
+
+    End Sub
+
+    ' バージョン情報ボタン押下
+    Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
+
+        Dim dlg As New dlgAbout
+        dlg.ShowDialog(Me)
+        dlg.Dispose()
+
+    End Sub
+
 End Class

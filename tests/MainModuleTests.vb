@@ -11,4 +11,12 @@ Public Class MainModuleTests
         Assert.Equal(expected, IsInteger(buf))
     End Sub
 
+    <Fact>
+    Sub HelpShowsWhyTheBrowserDidNotOpen()
+        Using frm As New frmMain
+            frm.Show()
+            Assert.NotEmpty(MessageOf(AddressOf frm.btnHelp.PerformClick))
+        End Using
+    End Sub
+
 End Class
