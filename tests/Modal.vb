@@ -15,7 +15,8 @@ Module Modal
         tmr.Start()
     End Sub
 
-    ' Runs run, closes the message box it shows and returns its message.
+    ' Runs run, closes the message box it shows and returns its message (Mono's message box is a
+    ' form that keeps the message in msgbox_text).
     Function MessageOf(ByVal run As Action) As String
         Dim message As String = Nothing
         WhenShown(Sub(box)
