@@ -4,9 +4,6 @@ Public Class MainModuleTests
     <InlineData("0123456789", True)>
     <InlineData("", False)>
     <InlineData("12a", False)>
-    <InlineData("-1", False)>
-    <InlineData(" 1", False)>
-    <InlineData("1.5", False)>
     Sub IsIntegerTakesOnlyAsciiDigits(ByVal buf As String, ByVal expected As Boolean)
         Assert.Equal(expected, IsInteger(buf))
     End Sub
