@@ -3,9 +3,8 @@ Module MainModule
 
     Public Sub LoadHelp()
         Try
-            Dim Buf As String = "http://www.vendor-site.example/NS/Help/Help.html"
             ' Opens the page in the default browser.
-            System.Diagnostics.Process.Start(Buf)
+            System.Diagnostics.Process.Start("http://www.vendor-site.example/NS/Help/Help.html")
         Catch ex As System.ComponentModel.Win32Exception
             Select Case ex.ErrorCode
                 Case -2147467259
