@@ -6,8 +6,6 @@ Public NotInheritable Class dlgAbout
     ''' </summary>
     Private Sub dlgAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim infoVersion As System.Version = My.Application.Info.Version
-
         ' アプリケーションのタイトル
         Me.lblProductName.Text = My.Application.Info.ProductName
 
@@ -40,10 +38,10 @@ Public NotInheritable Class dlgAbout
 
     Private Sub TextBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtURL.Enter, txtUserID.Enter
 
-        Dim me_ As System.Windows.Forms.TextBox = DirectCast(sender, System.Windows.Forms.TextBox)
+        Dim txt As System.Windows.Forms.TextBox = DirectCast(sender, System.Windows.Forms.TextBox)
 
         ' Selects the whole text whenever either read-only box gains focus.
-        me_.Select(0, me_.Text.Length)
+        txt.Select(0, txt.Text.Length)
 
     End Sub
 
