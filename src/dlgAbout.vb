@@ -9,10 +9,10 @@ Public NotInheritable Class dlgAbout
         ' アプリケーションのタイトル
         Me.lblProductName.Text = My.Application.Info.ProductName
 
-        ' バージョン情報テキスト書式変換（５）
+        ' バージョン情報テキスト書式変換
         Me.lblVersion.Text = String.Format(Me.lblVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
 
-        ' バージョン情報の表示形式（５）
+        ' バージョン情報の表示形式
         Me.lblVersion.Left = Me.lblProductName.Left + Me.lblProductName.Width + 10
 
         ' 著作権情報

@@ -9,7 +9,7 @@ Public Class dlgInput
 
     End Sub
 
-    ' OK ボタン押下（1003）
+    ' OK ボタン押下
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         ' Whitespace-only input arrives here empty, because the Validating handler trims the text
@@ -21,7 +21,7 @@ Public Class dlgInput
             Exit Sub
         End If
 
-        ' 設定名 存在チェック（1005）
+        ' 設定名 存在チェック
         With DirectCast(Me.Owner, frmMain).cbConfigName
             ' The owner must be frmMain. A name equal to the selected entry is accepted, so
             ' keeping the current name passes; a match with any other existing entry is rejected.
@@ -42,7 +42,7 @@ Public Class dlgInput
 
     End Sub
 
-    ' キャンセルボタン押下（1004）
+    ' キャンセルボタン押下
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
         ' ダイアログ戻り値
@@ -51,12 +51,12 @@ Public Class dlgInput
 
     End Sub
 
-    ' 名称テキストマウス入り（1002）
+    ' 名称テキスト フォーカス取得
     Private Sub txtName_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.Enter
         Me.txtName.Select(0, Me.txtName.Text.Length)
     End Sub
 
-    ' 無効変更中（1006）
+    ' 名称テキスト 検証中
     Private Sub txtName_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtName.Validating
 
         ' 前後空白除去
