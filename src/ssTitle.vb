@@ -7,7 +7,7 @@ Public NotInheritable Class ssTitle
     ''' <summary>
     ''' ShowDialog leaves a closed form undisposed; this releases it either way.
     ''' </summary>
-    Private Sub ssTitle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyClass.FormClosed
+    Private Sub ssTitle_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Me.Dispose()
     End Sub
 End Class
