@@ -23,15 +23,6 @@ Public Class dlgLicenceKey
 
     End Sub
 
-    ' キャンセルボタン押下
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-
-        ' ダイアログ戻り値
-        Me.DialogResult = Windows.Forms.DialogResult.Cancel
-        Me.Close()
-
-    End Sub
-
     ' 未入力チェック
     Private Function IsBlank(ByVal lbl As Label, ByVal txt As TextBox) As Boolean
 
